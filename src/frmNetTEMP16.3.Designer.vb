@@ -1,0 +1,66 @@
+Partial Class frmNetTEMP16
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chbB04 As System.Windows.Forms.CheckBox
+    Friend WithEvents chbA08 As System.Windows.Forms.CheckBox
+    Friend WithEvents chbA07 As System.Windows.Forms.CheckBox
+    Friend WithEvents chbA06 As System.Windows.Forms.CheckBox
+    Friend WithEvents chbA05 As System.Windows.Forms.CheckBox
+    Friend WithEvents chbA04 As System.Windows.Forms.CheckBox
+    Friend WithEvents chbA03 As System.Windows.Forms.CheckBox
+    Friend WithEvents chbA02 As System.Windows.Forms.CheckBox
+    Friend WithEvents chbA01 As System.Windows.Forms.CheckBox
+    Friend WithEvents tabSetting As System.Windows.Forms.TabPage
+    Friend WithEvents tabHelp As System.Windows.Forms.TabPage
+    Friend WithEvents tabAbout As System.Windows.Forms.TabPage
+    Friend WithEvents plSMain As System.Windows.Forms.Panel
+    Friend WithEvents plSDown As System.Windows.Forms.Panel
+    Friend WithEvents plSUp As System.Windows.Forms.Panel
+    Friend WithEvents gboxReadInterval As System.Windows.Forms.GroupBox
+    Friend WithEvents numReadInterval As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gboxRecord As System.Windows.Forms.GroupBox
+    Friend WithEvents labDirectry As System.Windows.Forms.Label
+    Friend WithEvents btnRecorBrowse As System.Windows.Forms.Button
+    Friend WithEvents txtSaveDirectory As System.Windows.Forms.TextBox
+    Friend WithEvents labRecordInterval As System.Windows.Forms.Label
+    Friend WithEvents numRecordInterval As System.Windows.Forms.NumericUpDown
+    Friend WithEvents gboxRecordPath As System.Windows.Forms.GroupBox
+    Friend WithEvents gboxSaveInterval As System.Windows.Forms.GroupBox
+    Friend WithEvents gboxUnit As System.Windows.Forms.GroupBox
+    Friend WithEvents rabUnitF As System.Windows.Forms.RadioButton
+    Friend WithEvents rabUnitC As System.Windows.Forms.RadioButton
+    Friend WithEvents tabAlarm As System.Windows.Forms.TabPage
+    Friend WithEvents gboxAlarmSetting As System.Windows.Forms.GroupBox
+    Friend WithEvents gboxEmailConfig As System.Windows.Forms.GroupBox
+    Friend WithEvents gboxALimitSetting As System.Windows.Forms.GroupBox
+    Friend WithEvents gboxALowerLimit As System.Windows.Forms.GroupBox
+    Friend WithEvents gboxAUperLimit As System.Windows.Forms.GroupBox
+    Friend WithEvents numUperA05 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labUperA05 As System.Windows.Forms.Label
+    Friend WithEvents numUperA04 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numUperA08 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labUperA04 As System.Windows.Forms.Label
+    Friend WithEvents labUperA08 As System.Windows.Forms.Label
+    Friend WithEvents numUperA03 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labUperA03 As System.Windows.Forms.Label
+    Friend WithEvents numUperA07 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numUperA02 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labUperA07 As System.Windows.Forms.Label
+    Friend WithEvents labUperA02 As System.Windows.Forms.Label
+    Friend WithEvents numUperA06 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numUperA01 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labUperA06 As System.Windows.Forms.Label
+    Friend WithEvents labUperA01 As System.Windows.Forms.Label
+    Friend WithEvents numALowerA04 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labALowerA07 As System.Windows.Forms.Label
+    Friend WithEvents numALowerA08 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labALowerA05 As System.Windows.Forms.Label
+    Friend WithEvents labALowerA04 As System.Windows.Forms.Label
+    Friend WithEvents numALowerA05 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labALowerA08 As System.Windows.Forms.Label
+    Friend WithEvents labALowerA01 As System.Windows.Forms.Label
+    Friend WithEvents numALowerA03 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labALowerA06 As System.Windows.Forms.Label
+    Friend WithEvents labALowerA03 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,61 @@
+Partial Class frmNetTEMP16
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents numALowerA01 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numALowerA07 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numALowerA06 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numALowerA02 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labALowerA02 As System.Windows.Forms.Label
+    Friend WithEvents gboxAlarmLimit As System.Windows.Forms.GroupBox
+    Friend WithEvents gboxBLowerLimit As System.Windows.Forms.GroupBox
+    Friend WithEvents gboxBUperLimit As System.Windows.Forms.GroupBox
+    Friend WithEvents numBUperB04 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numBUperB08 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labBUperB04 As System.Windows.Forms.Label
+    Friend WithEvents labBUperB08 As System.Windows.Forms.Label
+    Friend WithEvents numBUperB03 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labBUperB03 As System.Windows.Forms.Label
+    Friend WithEvents numBUperB07 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numBUperB02 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labBUperB07 As System.Windows.Forms.Label
+    Friend WithEvents labBUperB02 As System.Windows.Forms.Label
+    Friend WithEvents numBUperB06 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numBUperB01 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labBUperB06 As System.Windows.Forms.Label
+    Friend WithEvents labBUperB01 As System.Windows.Forms.Label
+    Friend WithEvents numBUperB05 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labBUperB05 As System.Windows.Forms.Label
+    Friend WithEvents numBLowerB04 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numBLowerB06 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numBLowerB08 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labBlowerB05 As System.Windows.Forms.Label
+    Friend WithEvents labBlowerB04 As System.Windows.Forms.Label
+    Friend WithEvents numBLowerB05 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labBlowerB08 As System.Windows.Forms.Label
+    Friend WithEvents labBlowerB01 As System.Windows.Forms.Label
+    Friend WithEvents numBLowerB03 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labBlowerB06 As System.Windows.Forms.Label
+    Friend WithEvents labBlowerB03 As System.Windows.Forms.Label
+    Friend WithEvents numBLowerB01 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numBLowerB07 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labBlowerB02 As System.Windows.Forms.Label
+    Friend WithEvents numBLowerB02 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents labBlowerB07 As System.Windows.Forms.Label
+    Friend WithEvents chbAlarmSendEmail As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAlarmExecuteApp As System.Windows.Forms.CheckBox
+    Friend WithEvents chbAlarmSound As System.Windows.Forms.CheckBox
+    Friend WithEvents gboxAlarmSound As System.Windows.Forms.GroupBox
+    Friend WithEvents btnBWaveFileBrowse As System.Windows.Forms.Button
+    Friend WithEvents txtBWaveFile As System.Windows.Forms.TextBox
+    Friend WithEvents btnAWaveFileBrowse As System.Windows.Forms.Button
+    Friend WithEvents labBWavePath As System.Windows.Forms.Label
+    Friend WithEvents txtAWaveFile As System.Windows.Forms.TextBox
+    Friend WithEvents labAwaveFilePath As System.Windows.Forms.Label
+    Friend WithEvents gboxAlamExeFile As System.Windows.Forms.GroupBox
+    Friend WithEvents btnBExeFileBrowse As System.Windows.Forms.Button
+    Friend WithEvents btnAExeFileBrowse As System.Windows.Forms.Button
+    Friend WithEvents txtBExeFile As System.Windows.Forms.TextBox
+    Friend WithEvents labAexeFilePath As System.Windows.Forms.Label
+    Friend WithEvents txtAExeFile As System.Windows.Forms.TextBox
+
+End Class
