@@ -6,7 +6,7 @@ Public Class PlaySound
     Private Const SND_FILENAME = &H20000
     Private Const SND_ALIAS = &H10000
     Private Const SND_SYNC = &H0
-    Public Sub PlaySound(ByVal fileName As String)
+    Public Sub PlayWAV(ByVal fileName As String)
         If System.IO.File.Exists(fileName) Then
             ' SND_SYNC blocks the caller until playback ends; SND_FILENAME treats the argument as
             ' a file path, not an alias.

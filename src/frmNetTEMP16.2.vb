@@ -48,6 +48,8 @@ Partial Public Class frmNetTEMP16
     Private sendMailCount As Integer = 0
 
     Private ARealTemp(7), BRealTemp(7) As String
+    ''' <summary>The last reading of channel turnNO: index 0 for group A, 1 for group B.</summary>
+    Private readTemp(1) As Double
     Dim MailSueecss As Integer = 0                               '''0为ok
 
     Private AError(7), Berror(7) As Double

@@ -664,4 +664,50 @@ Partial Public Class frmNetTEMP16
         End If
     End Function
 
+    ''' <summary>
+    ''' I2C start condition: SDA falls while SCL is high. SCL is left low for the first address bit.
+    ''' </summary>
+    Private Sub Start_IIC()
+        Call SDout(1)
+        Call Sclk(1)
+        Call Delay(1)
+        Call SDout(0)
+        Call Delay(1)
+        Call Sclk(0)
+    End Sub
+
+    ''' <summary>
+    ''' I2C stop condition: SDA rises while SCL is high.
+    ''' </summary>
+    Private Sub Stop_IIC()
+        Call SDout(0)
+        Call Sclk(1)
+        Call Delay(1)
+        Call SDout(1)
+        Call Delay(1)
+    End Sub
+
+    ''' <summary>
+    ''' One clock pulse: SCL high, then low.
+    ''' </summary>
+    Private Sub HiLowSCLK()
+        Call Sclk(1)
+        Call Delay(1)
+        Call Sclk(0)
+        Call Delay(1)
+    End Sub
+
+    Private Sub Delay(ByVal ms As Integer)
+        System.Threading.Thread.Sleep(ms)
+    End Sub
+
+    ''' <summary>
+    ''' Reads both data lines: index 0 is group A (CTS), 1 is group B (DSR), 1 for a high line.
+    ''' </summary>
+    Private Function SDin() As Byte()
+        Dim cts, dsr As Boolean
+        CtsDsrSDin(cts, dsr)
+        Return New Byte() {If(cts, 1, 0), If(dsr, 1, 0)}
+    End Function
+
 End Class

@@ -356,6 +356,14 @@ ErrorHandler:
                                 CStr(DateTime.Now.Day) & "D" & _
                                 CStr(DateTime.Now.Hour) & "h"
         FName = FName & ".csv"
+        If Not My.Computer.FileSystem.DirectoryExists(FPath) Then
+            My.Computer.FileSystem.CreateDirectory(FPath)
+        End If
+        ' A new file gets the header line first and restarts the row counter at 1.
+        If Not IO.File.Exists(FName) Then
+            ListNo = 1
+            My.Computer.FileSystem.WriteAllText(FName, "NO ,Time ,A00,A01,A02,A03,A04,A05,A06,A07,B00,B01,B02,B03,B04,B05,B06,B07" & vbNewLine, True)
+        End If
         ' This takes the current-temperature column of rows 0 to 7 of both lists, in the header's
         ' column order. Both lists must hold at least eight rows.
         Dim content As String = CStr(ListNo) & "," & CStr(DateTime.Now) & "," & _
@@ -376,14 +384,6 @@ ErrorHandler:
                                 lvwB.Items.Item(6).SubItems(1).Text & "," & _
                                 lvwB.Items.Item(7).SubItems(1).Text & vbNewLine
 
-        If Not My.Computer.FileSystem.DirectoryExists(FPath) Then
-            My.Computer.FileSystem.CreateDirectory(FPath)
-        End If
-        ' A new file gets the header line first and restarts the row counter at 1.
-        If Not IO.File.Exists(FName) Then
-            ListNo = 1
-            My.Computer.FileSystem.WriteAllText(FName, "NO ,Time ,A00,A01,A02,A03,A04,A05,A06,A07,B00,B01,B02,B03,B04,B05,B06,B07" & vbNewLine, True)
-        End If
         ' WriteAllText with True appends, so each call adds one row to the file.
         My.Computer.FileSystem.WriteAllText(FName, content, True)
         ListNo += 1

@@ -67,6 +67,13 @@ Partial Public Class frmNetTEMP16
         ' The choice is stored first so the next start opens in this language. Controls are then
         ' relabelled by name.
         Call LanguageSwitch.WriteDefaultLanguage(cboLanguage.SelectedValue)
+        ShowLanguage()
+    End Sub
+
+    ''' <summary>
+    ''' Relabels the form's controls and list headers in the language chosen in cboLanguage.
+    ''' </summary>
+    Private Sub ShowLanguage()
         Call LanguageSwitch.getNames(Me, cboLanguage.SelectedValue)
         ' Column headers are not controls, so getNames does not reach them. Their text comes from
         ' the form's ShowText items instead.
