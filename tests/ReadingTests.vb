@@ -90,8 +90,6 @@ Public Class ReadingTests
     <Fact>
     Public Sub ASavedOffsetIsAddedToTheValueShown()
         form.txtAErroCA01.Text = "1.5"
-        form.btnAErrorCSave.PerformClick()
-        Raise(form.btnBErrorSave, "OnClick", EventArgs.Empty)
         Raise(form.btnAErrorCSave, "OnClick", EventArgs.Empty)
         TickRead(form)
         Assert.Equal("26.50", Current(form.lvwA, 0))
