@@ -158,6 +158,7 @@ ErrorHandler:
     End Sub
 
     Private Sub txtBNickname_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBNickname.Leave
+        On Error Resume Next
         Dim lvis As ListView.SelectedListViewItemCollection = lvwB.SelectedItems
         lvis.Item(lvis.Count - 1).SubItems(5).Text = txtBNickname.Text
     End Sub

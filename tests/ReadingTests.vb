@@ -1,18 +1,10 @@
 Imports NetTEMP16
 
 Public Class ReadingTests
-    Implements IDisposable
-
-    Private ReadOnly form As frmNetTEMP16
+    Inherits FormTests
 
     Public Sub New()
-        ResetSettings(IO.Path.Combine(IO.Path.GetTempPath(), "nettemp16-records"))
-        WriteSensors("25.0", "-10.5", "--", "30", "22.25", "--", "0", "85", "20", "21", "22", "--", "-40", "100", "19.5", "18")
-        form = LoadedForm()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
+        MyBase.New(SixteenSensors)
     End Sub
 
     <Fact>

@@ -2,18 +2,10 @@ Imports NetTEMP16
 
 ''' <summary>The rules that readings rest on: decoding, the spike filter, smoothing and the range.</summary>
 Public Class RuleTests
-    Implements IDisposable
-
-    Private ReadOnly form As frmNetTEMP16
+    Inherits FormTests
 
     Public Sub New()
-        ResetSettings(IO.Path.Combine(IO.Path.GetTempPath(), "nettemp16-records"))
-        WriteSensors("20.0")
-        form = LoadedForm()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
+        MyBase.New("20.0")
     End Sub
 
     <Theory>

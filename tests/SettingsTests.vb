@@ -2,18 +2,14 @@ Imports NetTEMP16
 
 ''' <summary>The form's Load: saved settings, the language and the adapter.</summary>
 Public Class SettingsTests
-    Implements IDisposable
-
-    Private form As frmNetTEMP16
+    Inherits FormTests
 
     Public Sub New()
-        ResetSettings(IO.Path.Combine(IO.Path.GetTempPath(), "nettemp16-records"))
-        WriteSensors("25.0", "--", "--", "--", "--", "--", "--", "--", "--", "20.0")
-        form = LoadedForm()
+        MyBase.New("25.0", "--", "--", "--", "--", "--", "--", "--", "--", "20.0")
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
         LanguageSwitch.WriteDefaultLanguage("English")
     End Sub
 
@@ -73,5 +69,14 @@ Public Class SettingsTests
         Raise(form.txtANickname, "OnKeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
         Assert.Equal("Oven", form.lvwA.Items(0).SubItems(5).Text)
         Assert.Equal("Oven", Settings.A01Nickname)
+    End Sub
+
+    <Fact>
+    Public Sub LeavingANicknameBoxWithNoRowSelectedChangesNoRow()
+        form.txtANickname.Text = "Oven"
+        form.txtBNickname.Text = "Freezer"
+        Raise(form.txtANickname, "OnLeave", EventArgs.Empty)
+        Raise(form.txtBNickname, "OnLeave", EventArgs.Empty)
+        Assert.All(form.lvwA.Items.Cast(Of ListViewItem).Concat(form.lvwB.Items.Cast(Of ListViewItem)), Sub(row) Assert.Equal("", row.SubItems(5).Text))
     End Sub
 End Class

@@ -10,6 +10,7 @@ Imports NetTEMP16
 ''' </summary>
 Module TestHelpers
     Public ReadOnly SensorsFile As String = Path.Combine(Path.GetTempPath(), "nettemp16-sensors.txt")
+    Public ReadOnly SixteenSensors() As String = {"25.0", "-10.5", "--", "30", "22.25", "--", "0", "85", "20", "21", "22", "--", "-40", "100", "19.5", "18"}
 
     Private Declare Function dup Lib "libc" (ByVal fd As Integer) As Integer
     Private Declare Function dup2 Lib "libc" (ByVal fd As Integer, ByVal fd2 As Integer) As Integer
@@ -117,6 +118,28 @@ Module TestHelpers
         Return condition()
     End Function
 End Module
+
+''' <summary>
+''' A test of the main form: settings at their defaults, the records going to a new folder, the
+''' sensors giving the temperatures given, and a form loaded as the program loads it.
+''' </summary>
+Public MustInherit Class FormTests
+    Implements IDisposable
+
+    Protected ReadOnly records As String = Path.Combine(Path.GetTempPath(), "nettemp16-records")
+    Protected form As frmNetTEMP16
+
+    Protected Sub New(ParamArray sensors As String())
+        If Directory.Exists(records) Then Directory.Delete(records, True)
+        ResetSettings(records)
+        WriteSensors(sensors)
+        form = LoadedForm()
+    End Sub
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+End Class
 
 ''' <summary>An SMTP server on this machine's port 25 that keeps every message it is sent.</summary>
 Public Class SmtpListener

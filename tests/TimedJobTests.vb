@@ -3,20 +3,10 @@ Imports NetTEMP16
 
 ''' <summary>What timSaveFileAndAlarm and the alarms do with the readings.</summary>
 Public Class TimedJobTests
-    Implements IDisposable
-
-    Private ReadOnly records As String = Path.Combine(Path.GetTempPath(), "nettemp16-records")
-    Private form As frmNetTEMP16
+    Inherits FormTests
 
     Public Sub New()
-        If Directory.Exists(records) Then Directory.Delete(records, True)
-        ResetSettings(records)
-        WriteSensors("25.0", "-10.5", "--", "30", "22.25", "--", "0", "85", "20", "21", "22", "--", "-40", "100", "19.5", "18")
-        form = LoadedForm()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
+        MyBase.New(SixteenSensors)
     End Sub
 
     <Fact>
