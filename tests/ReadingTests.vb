@@ -63,20 +63,16 @@ Public Class ReadingTests
     Public Sub StopReadsNothingAndReadingIsRestoredAtLoad()
         form.Dispose()
         Settings.rabReadOrStop = False
-        Dim stopped As frmNetTEMP16 = LoadedForm()
-        Try
-            Assert.True(stopped.rabStopRead.Checked)
-            Dim deadline As Date = Now.AddSeconds(2.5)
-            While Now < deadline
-                Application.DoEvents()
-                Threading.Thread.Sleep(20)
-            End While
-            Assert.Equal("--", Current(stopped.lvwA, 0))
-            stopped.rabRead.Checked = True
-            Assert.True(WaitFor(Function() Current(stopped.lvwA, 0) = "25.00"))
-        Finally
-            stopped.Dispose()
-        End Try
+        form = LoadedForm()
+        Assert.True(form.rabStopRead.Checked)
+        Dim deadline As Date = Now.AddSeconds(2.5)
+        While Now < deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.Equal("--", Current(form.lvwA, 0))
+        form.rabRead.Checked = True
+        Assert.True(WaitFor(Function() Current(form.lvwA, 0) = "25.00"))
     End Sub
 
     <Fact>

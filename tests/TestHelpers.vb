@@ -63,14 +63,19 @@ Module TestHelpers
 
     ''' <summary>Ticks the reading timer, each time waiting for the read it started to be shown.</summary>
     Public Sub TickRead(ByVal form As frmNetTEMP16, Optional ByVal count As Integer = 1)
-        Dim threadFlag As FieldInfo = GetType(frmNetTEMP16).GetField("threadFlag", BindingFlags.NonPublic Or BindingFlags.Instance)
         For i As Integer = 1 To count
             Tick(form.TimerReadTemperatrue)
-            Dim deadline As Date = Now.AddSeconds(10)
-            While CBool(threadFlag.GetValue(form)) AndAlso Now < deadline
-                Threading.Thread.Sleep(10)
-            End While
+            WaitForRead(form)
         Next
+    End Sub
+
+    ''' <summary>Waits for the read that is running, if one is, to be shown.</summary>
+    Public Sub WaitForRead(ByVal form As frmNetTEMP16)
+        Dim threadFlag As FieldInfo = GetType(frmNetTEMP16).GetField("threadFlag", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim deadline As Date = Now.AddSeconds(10)
+        While CBool(threadFlag.GetValue(form)) AndAlso Now < deadline
+            Threading.Thread.Sleep(10)
+        End While
     End Sub
 
     Public Function Current(ByVal list As ListView, ByVal row As Integer) As String
@@ -137,6 +142,8 @@ Public MustInherit Class FormTests
     End Sub
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        form.TimerReadTemperatrue.Enabled = False
+        WaitForRead(form)
         form.Dispose()
     End Sub
 End Class
