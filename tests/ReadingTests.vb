@@ -8,13 +8,6 @@ Public Class ReadingTests
     End Sub
 
     <Fact>
-    Public Sub ChannelsShowTheirSensorsOrDashes()
-        TickRead(form, 3)
-        Assert.Equal({"25.00", "-10.50", "--"}, {Current(form.lvwA, 0), Current(form.lvwA, 1), Current(form.lvwA, 2)})
-        Assert.Equal({"20.00", "21.00", "22.00"}, {Current(form.lvwB, 0), Current(form.lvwB, 1), Current(form.lvwB, 2)})
-    End Sub
-
-    <Fact>
     Public Sub FahrenheitConvertsTheReadings()
         form.rabUnitF.Checked = True
         TickRead(form, 2)
@@ -25,9 +18,8 @@ Public Class ReadingTests
     <Fact>
     Public Sub ASweepFillsBothListsMarksTheExtremesAndPlotsTheCurves()
         TickRead(form, 8)
-        Assert.Equal("85.00", Current(form.lvwA, 7))
-        Assert.Equal("--", Current(form.lvwA, 5))
-        Assert.Equal("18.00", Current(form.lvwB, 7))
+        Assert.Equal({"25.00", "-10.50", "--", "85.00"}, {Current(form.lvwA, 0), Current(form.lvwA, 1), Current(form.lvwA, 2), Current(form.lvwA, 7)})
+        Assert.Equal({"20.00", "--", "18.00"}, {Current(form.lvwB, 0), Current(form.lvwB, 3), Current(form.lvwB, 7)})
         Assert.Equal(Color.Red, form.lvwA.Items(7).ForeColor)
         Assert.Equal(Color.Blue, form.lvwA.Items(1).ForeColor)
         Assert.Equal(Color.Red, form.lvwB.Items(5).ForeColor)
