@@ -22,7 +22,7 @@ Module TestHelpers
         End Get
     End Property
 
-    ''' <summary>Every setting back at its default value, and nothing else changed.</summary>
+    ''' <summary>Every setting back at its default value, but the record folder, which is the one given.</summary>
     Public Sub ResetSettings(ByVal recordFolder As String)
         For Each p As System.Configuration.SettingsProperty In Settings.Properties
             Settings(p.Name) = ComponentModel.TypeDescriptor.GetConverter(p.PropertyType).ConvertFromInvariantString(p.DefaultValue)
