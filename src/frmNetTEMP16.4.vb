@@ -419,7 +419,7 @@ ErrorHandler:
         If fbdSelectFile.FileName <> "" Then
             ' Paths under the program folder are stored relative to it. Other paths keep the full
             ' path.
-            txtAWaveFile.Text = fbdSelectFile.FileName.Replace(Application.StartupPath & "\", "")
+            txtAWaveFile.Text = fbdSelectFile.FileName.Replace(Application.StartupPath & IO.Path.DirectorySeparatorChar, "")
             My.Settings.AWaveFile = txtAWaveFile.Text
             My.Settings.Save()
         End If
@@ -434,7 +434,7 @@ ErrorHandler:
         End With
         fbdSelectFile.ShowDialog()
         If fbdSelectFile.FileName <> "" Then
-            txtBWaveFile.Text = fbdSelectFile.FileName.Replace(Application.StartupPath & "\", "")
+            txtBWaveFile.Text = fbdSelectFile.FileName.Replace(Application.StartupPath & IO.Path.DirectorySeparatorChar, "")
             My.Settings.BWaveFile = txtBWaveFile.Text
             My.Settings.Save()
         End If
