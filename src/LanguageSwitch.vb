@@ -45,31 +45,33 @@ Public Class LanguageSwitch
         reader = textReader
         xdoc = New XmlDocument
 
-        'Load data into memory generate XmlDocument object  
-        xdoc.Load(reader)
-        xe = xdoc.DocumentElement
-        'navigation node 
-        xnl = xe.SelectNodes("LanguageList/Item")
+        Try
+            'Load data into memory generate XmlDocument object  
+            xdoc.Load(reader)
+            xe = xdoc.DocumentElement
+            'navigation node 
+            xnl = xe.SelectNodes("LanguageList/Item")
 
-        For Each xn In xnl
-            Dim xaLanguage As XmlNode
-            Dim xaValue As XmlNode
-            Try
-                xaLanguage = xn.SelectSingleNode("@Language")
-                xaValue = xn.SelectSingleNode("@value")
+            For Each xn In xnl
+                Dim xaLanguage As XmlNode
+                Dim xaValue As XmlNode
+                Try
+                    xaLanguage = xn.SelectSingleNode("@Language")
+                    xaValue = xn.SelectSingleNode("@value")
 
-                ' Items with an empty Language attribute are skipped. Repeated items are kept as
-                ' separate rows.
-                If xaLanguage.InnerText <> "" Then
-                    dtLanguageList.Rows.Add(xaLanguage.InnerText, xaValue.InnerText)
-                End If
-            Catch ex As FormatException
-                Console.WriteLine(ex.ToString())
-                Continue For
-            End Try
-        Next
-
-        reader.Close()
+                    ' Items with an empty Language attribute are skipped. Repeated items are kept as
+                    ' separate rows.
+                    If xaLanguage.InnerText <> "" Then
+                        dtLanguageList.Rows.Add(xaLanguage.InnerText, xaValue.InnerText)
+                    End If
+                Catch ex As FormatException
+                    Console.WriteLine(ex.ToString())
+                    Continue For
+                End Try
+            Next
+        Finally
+            reader.Close()
+        End Try
         Return dtLanguageList
 
     End Function
@@ -80,8 +82,7 @@ Public Class LanguageSwitch
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Shared Function ReadDefaultLanguage() As String
-        ' Relative path, resolved against the current directory rather than StartupPath.
-        Dim reader As XmlTextReader = New XmlTextReader("languageConfig/LanguageDefine.xml")
+        Dim reader As XmlTextReader = New XmlTextReader(Application.StartupPath + "\languageConfig/LanguageDefine.xml")
         reader.XmlResolver = Nothing
         Dim xdoc As XmlDocument = New XmlDocument
         xdoc.Load(reader)
@@ -92,7 +93,7 @@ Public Class LanguageSwitch
         xe = xdoc.DocumentElement
         'navigation node
         xn = xe.SelectSingleNode("DefaultLanguage")
-        defaultLang = xn.ToString
+        defaultLang = "English"
         ' The element's text is used whenever it is non-empty.
         If xn.InnerText <> "" Then
             defaultLang = xn.InnerText
@@ -110,9 +111,9 @@ Public Class LanguageSwitch
     ''' <remarks></remarks>
     Public Shared Sub WriteDefaultLanguage(ByVal lang As String)
         Dim ds As New DataSet()
-        ' Relative path again. The file must yield a Language table with a DefaultLanguage column
-        ' and at least one row, and only the first row is changed.
-        ds.ReadXml("languageConfig/LanguageDefine.xml")
+        ' The file must yield a Language table with a DefaultLanguage column and at least one row,
+        ' and only the first row is changed.
+        ds.ReadXml(Application.StartupPath + "\languageConfig/LanguageDefine.xml")
 
         Dim dt As DataTable = ds.Tables("Language")
         dt.Rows(0).Item("DefaultLanguage") = lang
@@ -120,7 +121,7 @@ Public Class LanguageSwitch
         ds.AcceptChanges()
 
         ' The whole file is rewritten from the DataSet, so only what the DataSet holds is kept.
-        ds.WriteXml("languageConfig/LanguageDefine.xml")
+        ds.WriteXml(Application.StartupPath + "\languageConfig/LanguageDefine.xml")
 
     End Sub
 
@@ -145,12 +146,13 @@ Public Class LanguageSwitch
         file = New IO.FileInfo(path)
 
         If file.Exists = False Then
-            reader = New XmlTextReader(startPath + "\languageConfig/AppResource_English.xml")
-        Else
-            Dim textReader As New XmlTextReader(startPath + "\languageConfig/AppResource_" + lang + ".xml")
-            textReader.XmlResolver = Nothing
-            reader = textReader
+            path = startPath + "\languageConfig/AppResource_English.xml"
+        End If
+        Dim textReader As New XmlTextReader(path)
+        textReader.XmlResolver = Nothing
+        reader = textReader
 
+        Try
             Dim xdoc As XmlDocument = New XmlDocument
             xdoc.Load(reader)
             Dim xe As XmlNode = xdoc.DocumentElement
@@ -170,10 +172,10 @@ Public Class LanguageSwitch
                 End Try
             Next
 
-        End If
-
-        'close reader
-        reader.Close()
+        Finally
+            'close reader
+            reader.Close()
+        End Try
         Return htResources
     End Function
 
@@ -198,12 +200,13 @@ Public Class LanguageSwitch
         file = New IO.FileInfo(path)
 
         If file.Exists = False Then
-            reader = New XmlTextReader(startPath + "\languageConfig/AppResource_English.xml")
-        Else
-            Dim textReader As New XmlTextReader(startPath + "\languageConfig/AppResource_" + lang + ".xml")
-            textReader.XmlResolver = Nothing
-            reader = textReader
+            path = startPath + "\languageConfig/AppResource_English.xml"
+        End If
+        Dim textReader As New XmlTextReader(path)
+        textReader.XmlResolver = Nothing
+        reader = textReader
 
+        Try
             'Create an XmlDocument 
             Dim xdoc As XmlDocument = New XmlDocument()
             xdoc.Load(reader)
@@ -227,10 +230,10 @@ Public Class LanguageSwitch
                     Continue For
                 End Try
             Next
-        End If
-
-        'close reader
-        reader.Close()
+        Finally
+            'close reader
+            reader.Close()
+        End Try
         Return htShowtextResources
     End Function
 

@@ -45,7 +45,9 @@ Public Class SettingsTests
         form = LoadedForm()
         Assert.Equal("Chinese", form.cboLanguage.SelectedValue)
         Assert.Equal("报警", form.tabAlarm.Text)
-        form.cboLanguage.SelectedValue = "English"
+        ' A listed language with no file of its own is shown in English.
+        CType(form.cboLanguage.DataSource, Data.DataTable).Rows.Add("Français", "French")
+        form.cboLanguage.SelectedValue = "French"
         Assert.Equal("Real data", form.tabRealData.Text)
         Assert.Equal("Temperature", form.lvwA.Columns(1).Text)
     End Sub
@@ -72,11 +74,14 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub LeavingANicknameBoxWithNoRowSelectedChangesNoRow()
+    Public Sub EnterOrLeavingANicknameBoxWithNoRowSelectedChangesNoRow()
         form.txtANickname.Text = "Oven"
         form.txtBNickname.Text = "Freezer"
-        Raise(form.txtANickname, "OnLeave", EventArgs.Empty)
-        Raise(form.txtBNickname, "OnLeave", EventArgs.Empty)
+        For Each box As TextBox In {form.txtANickname, form.txtBNickname}
+            Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
+            Raise(box, "OnLeave", EventArgs.Empty)
+        Next
         Assert.All(form.lvwA.Items.Cast(Of ListViewItem).Concat(form.lvwB.Items.Cast(Of ListViewItem)), Sub(row) Assert.Equal("", row.SubItems(5).Text))
+        Assert.Equal({"", ""}, {Settings.A01Nickname, Settings.B01Nickname})
     End Sub
 End Class
