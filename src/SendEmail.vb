@@ -32,6 +32,9 @@ Public Class SendEmail
             client.Send(message) '发送邮件
         Catch ex As Exception
             Return False
+        Finally
+            message.Dispose()
+            client.Dispose()
         End Try
         Return True
     End Function

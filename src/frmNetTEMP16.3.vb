@@ -139,9 +139,6 @@ Partial Public Class frmNetTEMP16
         Else
             lvwB.Items(turnNO - 2).BackColor = Color.White
         End If
-        If turnNO = 8 Then
-            ChartxA& += 1
-        End If
         Select Case turnNO
             Case 1
                 If boolA Then

@@ -85,6 +85,7 @@ ErrorHandler:
 
     Private Sub txtANickname_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtANickname.KeyPress
         Dim lvis As ListView.SelectedListViewItemCollection = lvwA.SelectedItems
+        If lvis.Count = 0 Then Exit Sub
         ' The nickname is saved to settings only when Enter is pressed. Leaving the box updates
         ' the list but not the settings.
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
@@ -126,6 +127,7 @@ ErrorHandler:
 
     Private Sub txtBNickname_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtBNickname.KeyPress
         Dim lvis As ListView.SelectedListViewItemCollection = lvwB.SelectedItems
+        If lvis.Count = 0 Then Exit Sub
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
             lvis.Item(lvis.Count - 1).SubItems(5).Text = txtBNickname.Text
             Select Case lvis.Item(lvis.Count - 1).Index + 1
@@ -412,7 +414,7 @@ ErrorHandler:
         Dim sFile As String = txtAWaveFile.Text
         Dim fbdSelectFile As New OpenFileDialog
         With fbdSelectFile
-            .FileName = Application.StartupPath & sFile
+            .FileName = Application.StartupPath & IO.Path.DirectorySeparatorChar & sFile
             .Filter = "wave files|*.wav"
         End With
         fbdSelectFile.ShowDialog()
@@ -429,7 +431,7 @@ ErrorHandler:
         Dim sFile As String = txtBWaveFile.Text
         Dim fbdSelectFile As New OpenFileDialog
         With fbdSelectFile
-            .FileName = Application.StartupPath & sFile
+            .FileName = Application.StartupPath & IO.Path.DirectorySeparatorChar & sFile
             .Filter = "wave files|*.wav"
         End With
         fbdSelectFile.ShowDialog()

@@ -36,6 +36,12 @@ Public Class TimedJobTests
         Settings.AExeFile = program
         Settings.AUperA01 = 20
         form = LoadedForm()
+        ' Browsing for a wave file and cancelling keeps the file there was.
+        ClosingMessageBoxes(form, Sub()
+                                      Raise(form.btnAWaveFileBrowse, "OnClick", EventArgs.Empty)
+                                      Raise(form.btnBWaveFileBrowse, "OnClick", EventArgs.Empty)
+                                  End Sub)
+        Assert.Equal({"\wav\notify.wav", "\wav\ok.wav"}, {Settings.AWaveFile, Settings.BWaveFile})
 
         Dim played As String = StandardErrorOf(Sub() TickRead(form))
         Assert.Contains("notify.wav", played)
