@@ -7,7 +7,7 @@ Imports System.Drawing.Printing
 Partial Public Class frmNetTEMP16
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button5_Click(ByVal sender As System.Object, _
+    Private Sub btnAErrorCSave_Click(ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles btnAErrorCSave.Click
         ' Val reads the leading number and ignores the rest, always with '.' as the decimal
         ' separator. "1.5C" gives 1.5, "1,5" gives 1, and empty or non-numeric text gives 0, so a
@@ -106,87 +106,87 @@ Partial Public Class frmNetTEMP16
 
     ''' <summary>
     ''' Click fires only on user action, after AutoCheck has already toggled the box, so Checked
-    ''' holds the new state. Setting Checked in code does not raise Click and leaves isBootLostA
+    ''' holds the new state. Setting Checked in code does not raise Click and leaves isUserCheckedA
     ''' unchanged.
     ''' </summary>
     Private Sub chbA01_Click(ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles chbA01.Click
-        isBootLostA(0) = chbA01.Checked
+        isUserCheckedA(0) = chbA01.Checked
     End Sub
 
     Private Sub chbA02_Click(ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles chbA02.Click
-        isBootLostA(1) = chbA02.Checked
+        isUserCheckedA(1) = chbA02.Checked
     End Sub
 
     Private Sub chbA03_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles chbA03.Click
-        isBootLostA(2) = chbA03.Checked
+        isUserCheckedA(2) = chbA03.Checked
     End Sub
 
     Private Sub chbA04_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles chbA04.Click
-        isBootLostA(3) = chbA04.Checked
+        isUserCheckedA(3) = chbA04.Checked
     End Sub
 
     Private Sub chbA05_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles chbA05.Click
-        isBootLostA(4) = chbA05.Checked
+        isUserCheckedA(4) = chbA05.Checked
     End Sub
 
     Private Sub chbA06_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles chbA06.Click
-        isBootLostA(5) = chbA06.Checked
+        isUserCheckedA(5) = chbA06.Checked
     End Sub
 
     Private Sub chbA07_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles chbA07.Click
-        isBootLostA(6) = chbA07.Checked
+        isUserCheckedA(6) = chbA07.Checked
     End Sub
 
     Private Sub chbA08_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles chbA08.Click
-        isBootLostA(7) = chbA08.Checked
+        isUserCheckedA(7) = chbA08.Checked
     End Sub
 
     Private Sub chbB01_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles chbB01.Click
-        isBootLostB(0) = chbB01.Checked
+        isUserCheckedB(0) = chbB01.Checked
     End Sub
 
     Private Sub chbB02_Click(ByVal sender As System.Object, _
        ByVal e As System.EventArgs) Handles chbB02.Click
-        isBootLostB(1) = chbB02.Checked
+        isUserCheckedB(1) = chbB02.Checked
     End Sub
 
     Private Sub chbB03_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles chbB03.Click
-        isBootLostB(2) = chbB03.Checked
+        isUserCheckedB(2) = chbB03.Checked
     End Sub
 
     Private Sub chbB04_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles chbB04.Click
-        isBootLostB(3) = chbB04.Checked
+        isUserCheckedB(3) = chbB04.Checked
     End Sub
 
     Private Sub chbB05_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles chbB05.Click
-        isBootLostB(4) = chbB05.Checked
+        isUserCheckedB(4) = chbB05.Checked
     End Sub
 
     Private Sub chbB06_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles chbB06.Click
-        isBootLostB(5) = chbB06.Checked
+        isUserCheckedB(5) = chbB06.Checked
 
     End Sub
 
     Private Sub chbB07_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles chbB07.Click
-        isBootLostB(6) = chbB07.Checked
+        isUserCheckedB(6) = chbB07.Checked
     End Sub
 
     Private Sub chbB08_Click(ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles chbB08.Click
-        isBootLostB(7) = chbB08.Checked
+        isUserCheckedB(7) = chbB08.Checked
     End Sub
 End Class

@@ -76,6 +76,6 @@ Partial Public Class frmNetTEMP16
 
     Dim htShowText As Hashtable = New Hashtable
     Dim isFormLoadOver As Boolean = False
-    Dim isBootLostA(7) As Boolean
-    Dim isBootLostB(7) As Boolean
+    Dim isUserCheckedA(7) As Boolean
+    Dim isUserCheckedB(7) As Boolean
 End Class

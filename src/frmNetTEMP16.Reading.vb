@@ -6,8 +6,8 @@ Imports System.xml
 Partial Public Class frmNetTEMP16
     Inherits System.Windows.Forms.Form
     ''' <summary>
-    ''' Updates both lists and both charts for channel turnNO (1 to 8), using readTemp, boolA and
-    ''' boolB as left by readTempreature.
+    ''' Updates both lists and both charts for channel turnNO (1 to 8), using readTemp,
+    ''' hasReadingA and hasReadingB as left by readTempreature.
     ''' </summary>
     Public Sub GUIControl()
         ' Turns off the Windows Forms check that throws when controls are touched from a thread
@@ -18,7 +18,7 @@ Partial Public Class frmNetTEMP16
         '判断是否有校准文件，如果有则需"+增加"
         readTemp(0) += AError(turnNO - 1)
         readTemp(1) += Berror(turnNO - 1)
-        If boolA Then
+        If hasReadingA Then
             ' The first reading of a channel seeds Maximum, Minimum and Average alike.
             If AFirstData(turnNO - 1) = False Then
                 AFirstData(turnNO - 1) = True
@@ -84,7 +84,7 @@ Partial Public Class frmNetTEMP16
         Catch
         End Try
 
-        If boolB Then
+        If hasReadingB Then
             If Not BFirstData(turnNO - 1) Then
                 BFirstData(turnNO - 1) = True
                 lvwB.Items(turnNO - 1).SubItems(2).Text = Format(readTemp(1), "0.00")
@@ -141,14 +141,14 @@ Partial Public Class frmNetTEMP16
         End If
         Select Case turnNO
             Case 1
-                If boolA Then
+                If hasReadingA Then
                     If chbA01.Checked = True Then
                         AxTChartA.Series(0).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
                         ' With the box off, the channel is still plotted and its box turned back
-                        ' on when isBootLostA is set for it. The Else branch below clears the box
+                        ' on when isUserCheckedA is set for it. The Else branch below clears the box
                         ' whenever the channel gives no reading.
-                        If isBootLostA(0) = True Then
+                        If isUserCheckedA(0) = True Then
                             chbA01.Checked = True
                             AxTChartA.Series(0).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -157,11 +157,11 @@ Partial Public Class frmNetTEMP16
                     chbA01.Checked = False
                 End If
 
-                If boolB Then
+                If hasReadingB Then
                     If chbB01.Checked = True Then
                         AxTChartB.Series(0).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostB(0) = True Then
+                        If isUserCheckedB(0) = True Then
                             chbB01.Checked = True
                             AxTChartB.Series(0).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -170,11 +170,11 @@ Partial Public Class frmNetTEMP16
                     chbB01.Checked = False
                 End If
             Case 2
-                If boolA Then
+                If hasReadingA Then
                     If chbA02.Checked = True Then
                         AxTChartA.Series(1).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostA(1) = True Then
+                        If isUserCheckedA(1) = True Then
                             chbA02.Checked = True
                             AxTChartA.Series(1).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -183,11 +183,11 @@ Partial Public Class frmNetTEMP16
                     chbA02.Checked = False
                 End If
 
-                If boolB Then
+                If hasReadingB Then
                     If chbB02.Checked = True Then
                         AxTChartB.Series(1).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostB(1) = True Then
+                        If isUserCheckedB(1) = True Then
                             chbB02.Checked = True
                             AxTChartB.Series(1).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -196,11 +196,11 @@ Partial Public Class frmNetTEMP16
                     chbB02.Checked = False
                 End If
             Case 3
-                If boolA Then
+                If hasReadingA Then
                     If chbA03.Checked = True Then
                         AxTChartA.Series(2).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostA(2) = True Then
+                        If isUserCheckedA(2) = True Then
                             chbA03.Checked = True
                             AxTChartA.Series(2).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -209,11 +209,11 @@ Partial Public Class frmNetTEMP16
                     chbA03.Checked = False
                 End If
 
-                If boolB Then
+                If hasReadingB Then
                     If chbB03.Checked = True Then
                         AxTChartB.Series(2).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostB(2) = True Then
+                        If isUserCheckedB(2) = True Then
                             chbB03.Checked = True
                             AxTChartB.Series(2).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -222,11 +222,11 @@ Partial Public Class frmNetTEMP16
                     chbB03.Checked = False
                 End If
             Case 4
-                If boolA Then
+                If hasReadingA Then
                     If chbA04.Checked = True Then
                         AxTChartA.Series(3).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostA(3) = True Then
+                        If isUserCheckedA(3) = True Then
                             chbA04.Checked = True
                             AxTChartA.Series(3).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -235,11 +235,11 @@ Partial Public Class frmNetTEMP16
                     chbA04.Checked = False
                 End If
 
-                If boolB Then
+                If hasReadingB Then
                     If chbB04.Checked = True Then
                         AxTChartB.Series(3).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostB(3) = True Then
+                        If isUserCheckedB(3) = True Then
                             chbB04.Checked = True
                             AxTChartB.Series(3).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -248,11 +248,11 @@ Partial Public Class frmNetTEMP16
                     chbB04.Checked = False
                 End If
             Case 5
-                If boolA Then
+                If hasReadingA Then
                     If chbA05.Checked = True Then
                         AxTChartA.Series(4).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostA(4) = True Then
+                        If isUserCheckedA(4) = True Then
                             chbA05.Checked = True
                             AxTChartA.Series(4).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -261,11 +261,11 @@ Partial Public Class frmNetTEMP16
                     chbA05.Checked = False
                 End If
 
-                If boolB Then
+                If hasReadingB Then
                     If chbB05.Checked = True Then
                         AxTChartB.Series(4).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostB(4) = True Then
+                        If isUserCheckedB(4) = True Then
                             chbB05.Checked = True
                             AxTChartB.Series(4).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -275,11 +275,11 @@ Partial Public Class frmNetTEMP16
                 End If
 
             Case 6
-                If boolA Then
+                If hasReadingA Then
                     If chbA06.Checked = True Then
                         AxTChartA.Series(5).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostA(5) = True Then
+                        If isUserCheckedA(5) = True Then
                             chbA06.Checked = True
                             AxTChartA.Series(5).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -288,11 +288,11 @@ Partial Public Class frmNetTEMP16
                     chbA06.Checked = False
                 End If
 
-                If boolB Then
+                If hasReadingB Then
                     If chbB06.Checked = True Then
                         AxTChartB.Series(5).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostB(5) = True Then
+                        If isUserCheckedB(5) = True Then
                             chbB06.Checked = True
                             AxTChartB.Series(5).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -301,11 +301,11 @@ Partial Public Class frmNetTEMP16
                     chbB06.Checked = False
                 End If
             Case 7
-                If boolA Then
+                If hasReadingA Then
                     If chbA07.Checked = True Then
                         AxTChartA.Series(6).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostA(6) = True Then
+                        If isUserCheckedA(6) = True Then
                             chbA07.Checked = True
                             AxTChartA.Series(6).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -314,11 +314,11 @@ Partial Public Class frmNetTEMP16
                     chbA07.Checked = False
                 End If
 
-                If boolB Then
+                If hasReadingB Then
                     If chbB07.Checked = True Then
                         AxTChartB.Series(6).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostB(6) = True Then
+                        If isUserCheckedB(6) = True Then
                             chbB07.Checked = True
                             AxTChartB.Series(6).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -327,11 +327,11 @@ Partial Public Class frmNetTEMP16
                     chbB07.Checked = False
                 End If
             Case 8
-                If boolA Then
+                If hasReadingA Then
                     If chbA08.Checked = True Then
                         AxTChartA.Series(7).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostA(7) = True Then
+                        If isUserCheckedA(7) = True Then
                             chbA08.Checked = True
                             AxTChartA.Series(7).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -340,11 +340,11 @@ Partial Public Class frmNetTEMP16
                     chbA08.Checked = False
                 End If
 
-                If boolB Then
+                If hasReadingB Then
                     If chbB08.Checked = True Then
                         AxTChartB.Series(7).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                     Else
-                        If isBootLostB(7) = True Then
+                        If isUserCheckedB(7) = True Then
                             chbB08.Checked = True
                             AxTChartB.Series(7).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
                         End If
@@ -399,8 +399,8 @@ Partial Public Class frmNetTEMP16
     End Sub
 
     ''' <summary>
-    ''' Reads channel turnNO from both sensor groups in one bus transaction. It sets boolA and boolB
-    ''' and returns index 0 for group A and 1 for group B.
+    ''' Reads channel turnNO from both sensor groups in one bus transaction. It sets hasReadingA and
+    ''' hasReadingB and returns index 0 for group A and 1 for group B.
     ''' </summary>
     Public Function readTempreature(ByVal turnNO As Integer) As Double()
         Control.CheckForIllegalCrossThreadCalls = False
@@ -472,14 +472,14 @@ Partial Public Class frmNetTEMP16
         ' The clock slot after the address returns one bit per group. A 1 there means no device
         ' answered on that group, and its channel is treated as having no reading.
         If ArrBits(0) = 1 Then
-            boolA = False
+            hasReadingA = False
         Else
-            boolA = True
+            hasReadingA = True
         End If
         If ArrBits(1) = 1 Then
-            boolB = False
+            hasReadingB = False
         Else
-            boolB = True
+            hasReadingB = True
         End If
         If ArrBits(0) = 1 Then
             Console.Write("er")

@@ -284,7 +284,7 @@ ErrorHandler:
         TimerReadTemperatrue.Enabled = rabRead.Checked
     End Sub
 
-    Private Sub timSaveFile_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timSaveFileAndAlarm.Tick
+    Private Sub timSaveFileAndAlarm_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timSaveFileAndAlarm.Tick
 
         ' The counter is checked before it is incremented, so after each save the next one comes
         ' exactly numRecordInterval ticks later.

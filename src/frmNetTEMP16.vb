@@ -10,8 +10,8 @@ Imports System.Collections
 Partial Public Class frmNetTEMP16
 	Inherits System.Windows.Forms.Form
 
-    Dim boolA As Boolean
-    Dim boolB As Boolean
+    Dim hasReadingA As Boolean
+    Dim hasReadingB As Boolean
     Dim ListNo As Long '设置实时数据里面的列表项的序号记录保存文件时的列表的序号没有提前为0
 
     'Windows 窗体设计器所必需的
