@@ -2,8 +2,9 @@ Partial Public Class frmNetTEMP16
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Restores every saved setting into its control and the arrays the jobs read, applies the
-    ''' saved language and opens the adapter's port. The change handlers act only once it is over.
+    ''' Restores every saved setting into its control and the arrays that reading and alarms use,
+    ''' applies the saved language and opens the adapter's port. The change handlers act only once
+    ''' it is over.
     ''' </summary>
     Private Sub frmNetTEMP16_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If My.Settings.rabReadOrStop Then
