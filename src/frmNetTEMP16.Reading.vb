@@ -143,14 +143,14 @@ Partial Public Class frmNetTEMP16
             Case 1
                 If hasReadingA Then
                     If chbA01.Checked = True Then
-                        AxTChartA.Series(0).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartA.Series(0).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         ' With the box off, the channel is still plotted and its box turned back
                         ' on when isUserCheckedA is set for it. The Else branch below clears the box
                         ' whenever the channel gives no reading.
                         If isUserCheckedA(0) = True Then
                             chbA01.Checked = True
-                            AxTChartA.Series(0).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartA.Series(0).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -159,11 +159,11 @@ Partial Public Class frmNetTEMP16
 
                 If hasReadingB Then
                     If chbB01.Checked = True Then
-                        AxTChartB.Series(0).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartB.Series(0).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedB(0) = True Then
                             chbB01.Checked = True
-                            AxTChartB.Series(0).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartB.Series(0).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -172,11 +172,11 @@ Partial Public Class frmNetTEMP16
             Case 2
                 If hasReadingA Then
                     If chbA02.Checked = True Then
-                        AxTChartA.Series(1).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartA.Series(1).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedA(1) = True Then
                             chbA02.Checked = True
-                            AxTChartA.Series(1).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartA.Series(1).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -185,11 +185,11 @@ Partial Public Class frmNetTEMP16
 
                 If hasReadingB Then
                     If chbB02.Checked = True Then
-                        AxTChartB.Series(1).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartB.Series(1).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedB(1) = True Then
                             chbB02.Checked = True
-                            AxTChartB.Series(1).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartB.Series(1).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -198,11 +198,11 @@ Partial Public Class frmNetTEMP16
             Case 3
                 If hasReadingA Then
                     If chbA03.Checked = True Then
-                        AxTChartA.Series(2).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartA.Series(2).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedA(2) = True Then
                             chbA03.Checked = True
-                            AxTChartA.Series(2).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartA.Series(2).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -211,11 +211,11 @@ Partial Public Class frmNetTEMP16
 
                 If hasReadingB Then
                     If chbB03.Checked = True Then
-                        AxTChartB.Series(2).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartB.Series(2).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedB(2) = True Then
                             chbB03.Checked = True
-                            AxTChartB.Series(2).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartB.Series(2).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -224,11 +224,11 @@ Partial Public Class frmNetTEMP16
             Case 4
                 If hasReadingA Then
                     If chbA04.Checked = True Then
-                        AxTChartA.Series(3).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartA.Series(3).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedA(3) = True Then
                             chbA04.Checked = True
-                            AxTChartA.Series(3).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartA.Series(3).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -237,11 +237,11 @@ Partial Public Class frmNetTEMP16
 
                 If hasReadingB Then
                     If chbB04.Checked = True Then
-                        AxTChartB.Series(3).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartB.Series(3).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedB(3) = True Then
                             chbB04.Checked = True
-                            AxTChartB.Series(3).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartB.Series(3).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -250,11 +250,11 @@ Partial Public Class frmNetTEMP16
             Case 5
                 If hasReadingA Then
                     If chbA05.Checked = True Then
-                        AxTChartA.Series(4).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartA.Series(4).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedA(4) = True Then
                             chbA05.Checked = True
-                            AxTChartA.Series(4).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartA.Series(4).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -263,11 +263,11 @@ Partial Public Class frmNetTEMP16
 
                 If hasReadingB Then
                     If chbB05.Checked = True Then
-                        AxTChartB.Series(4).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartB.Series(4).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedB(4) = True Then
                             chbB05.Checked = True
-                            AxTChartB.Series(4).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartB.Series(4).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -277,11 +277,11 @@ Partial Public Class frmNetTEMP16
             Case 6
                 If hasReadingA Then
                     If chbA06.Checked = True Then
-                        AxTChartA.Series(5).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartA.Series(5).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedA(5) = True Then
                             chbA06.Checked = True
-                            AxTChartA.Series(5).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartA.Series(5).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -290,11 +290,11 @@ Partial Public Class frmNetTEMP16
 
                 If hasReadingB Then
                     If chbB06.Checked = True Then
-                        AxTChartB.Series(5).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartB.Series(5).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedB(5) = True Then
                             chbB06.Checked = True
-                            AxTChartB.Series(5).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartB.Series(5).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -303,11 +303,11 @@ Partial Public Class frmNetTEMP16
             Case 7
                 If hasReadingA Then
                     If chbA07.Checked = True Then
-                        AxTChartA.Series(6).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartA.Series(6).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedA(6) = True Then
                             chbA07.Checked = True
-                            AxTChartA.Series(6).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartA.Series(6).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -316,11 +316,11 @@ Partial Public Class frmNetTEMP16
 
                 If hasReadingB Then
                     If chbB07.Checked = True Then
-                        AxTChartB.Series(6).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartB.Series(6).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedB(6) = True Then
                             chbB07.Checked = True
-                            AxTChartB.Series(6).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartB.Series(6).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -329,11 +329,11 @@ Partial Public Class frmNetTEMP16
             Case 8
                 If hasReadingA Then
                     If chbA08.Checked = True Then
-                        AxTChartA.Series(7).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartA.Series(7).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedA(7) = True Then
                             chbA08.Checked = True
-                            AxTChartA.Series(7).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartA.Series(7).AddXY(ChartxA&, readTemp(0), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -342,11 +342,11 @@ Partial Public Class frmNetTEMP16
 
                 If hasReadingB Then
                     If chbB08.Checked = True Then
-                        AxTChartB.Series(7).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                        AxTChartB.Series(7).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                     Else
                         If isUserCheckedB(7) = True Then
                             chbB08.Checked = True
-                            AxTChartB.Series(7).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate).ToString, 5)
+                            AxTChartB.Series(7).AddXY(ChartxA&, readTemp(1), FormatDateTime(Now, DateFormat.GeneralDate), 5)
                         End If
                     End If
                 Else
@@ -657,7 +657,7 @@ Partial Public Class frmNetTEMP16
             ' A leading "1" marks a two's-complement negative value. Example: "111111111111" is
             ' 4095, 4096 - 4095 = 1, giving -0.0625.
             ftempature = 4096 - ftempature
-            getResualtTemp = ftempature * -(1) * 0.0625
+            getResualtTemp = ftempature * -1 * 0.0625
         End If
     End Function
 

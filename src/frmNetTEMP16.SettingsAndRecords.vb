@@ -312,7 +312,7 @@ ErrorHandler:
                 Next
                 If SendEmail.sendEmial(txtMailSMTP.Text, txtMailEmail.Text, txtMailUsername.Text, txtMailPassword.Text, "NetTEMP 16 " & txtMailPerfix.Text, emialBody, txtMailReciveMail.Text) Then
                     MailSueecss += 1
-                    labSendEmailCount.Text = indexHtValue(htShowText, "sendCount") & CStr(MailSueecss)
+                    labSendEmailCount.Text = indexHtValue(htShowText, "sendCount") & MailSueecss
                 Else
                     MsgBox(indexHtValue(htShowText, "sendFaild"))
                 End If
@@ -339,7 +339,7 @@ ErrorHandler:
                 If emialBody.Length > 2 Then
                     If SendEmail.sendEmial(txtMailSMTP.Text, txtMailEmail.Text, txtMailUsername.Text, txtMailPassword.Text, "NetTEMP 16 " & txtMailPerfix.Text, emialBody, txtMailReciveMail.Text) Then
                         MailSueecss += 1
-                        labSendEmailCount.Text = indexHtValue(htShowText, "sendCount") & CStr(MailSueecss)
+                        labSendEmailCount.Text = indexHtValue(htShowText, "sendCount") & MailSueecss
                     Else
                         MsgBox(indexHtValue(htShowText, "sendFaild"))
                     End If
@@ -354,10 +354,10 @@ ErrorHandler:
         ' The name includes the port and the current hour, so each hour and each port gets its own
         ' file.
         Dim FName As String = FPath & "\NetTEMP 16_" & cboCOMPort.Text & "_" & _
-                                CStr(DateTime.Now.Year) & "Y" & _
-                                CStr(DateTime.Now.Month) & "M" & _
-                                CStr(DateTime.Now.Day) & "D" & _
-                                CStr(DateTime.Now.Hour) & "h"
+                                DateTime.Now.Year & "Y" & _
+                                DateTime.Now.Month & "M" & _
+                                DateTime.Now.Day & "D" & _
+                                DateTime.Now.Hour & "h"
         FName = FName & ".csv"
         If Not My.Computer.FileSystem.DirectoryExists(FPath) Then
             My.Computer.FileSystem.CreateDirectory(FPath)
@@ -369,7 +369,7 @@ ErrorHandler:
         End If
         ' This takes the current-temperature column of rows 0 to 7 of both lists, in the header's
         ' column order. Both lists must hold at least eight rows.
-        Dim content As String = CStr(ListNo) & "," & CStr(DateTime.Now) & "," & _
+        Dim content As String = ListNo & "," & DateTime.Now & "," & _
                                 lvwA.Items.Item(0).SubItems(1).Text & "," & _
                                 lvwA.Items.Item(1).SubItems(1).Text & "," & _
                                 lvwA.Items.Item(2).SubItems(1).Text & "," & _
