@@ -412,16 +412,16 @@ ErrorHandler:
 
     Private Sub btnAWaveFileBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAWaveFileBrowse.Click
         Dim sFile As String = txtAWaveFile.Text
-        Dim fbdSelectFile As New OpenFileDialog
-        With fbdSelectFile
+        Dim ofdSelectFile As New OpenFileDialog
+        With ofdSelectFile
             .FileName = Application.StartupPath & IO.Path.DirectorySeparatorChar & sFile
             .Filter = "wave files|*.wav"
         End With
-        fbdSelectFile.ShowDialog()
-        If fbdSelectFile.FileName <> "" Then
+        ofdSelectFile.ShowDialog()
+        If ofdSelectFile.FileName <> "" Then
             ' Paths under the program folder are stored relative to it. Other paths keep the full
             ' path.
-            txtAWaveFile.Text = fbdSelectFile.FileName.Replace(Application.StartupPath & IO.Path.DirectorySeparatorChar, "")
+            txtAWaveFile.Text = ofdSelectFile.FileName.Replace(Application.StartupPath & IO.Path.DirectorySeparatorChar, "")
             My.Settings.AWaveFile = txtAWaveFile.Text
             My.Settings.Save()
         End If
@@ -429,14 +429,14 @@ ErrorHandler:
 
     Private Sub btnBWaveFileBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBWaveFileBrowse.Click
         Dim sFile As String = txtBWaveFile.Text
-        Dim fbdSelectFile As New OpenFileDialog
-        With fbdSelectFile
+        Dim ofdSelectFile As New OpenFileDialog
+        With ofdSelectFile
             .FileName = Application.StartupPath & IO.Path.DirectorySeparatorChar & sFile
             .Filter = "wave files|*.wav"
         End With
-        fbdSelectFile.ShowDialog()
-        If fbdSelectFile.FileName <> "" Then
-            txtBWaveFile.Text = fbdSelectFile.FileName.Replace(Application.StartupPath & IO.Path.DirectorySeparatorChar, "")
+        ofdSelectFile.ShowDialog()
+        If ofdSelectFile.FileName <> "" Then
+            txtBWaveFile.Text = ofdSelectFile.FileName.Replace(Application.StartupPath & IO.Path.DirectorySeparatorChar, "")
             My.Settings.BWaveFile = txtBWaveFile.Text
             My.Settings.Save()
         End If
@@ -450,30 +450,30 @@ ErrorHandler:
 
     Private Sub btnAExeFileBrowse_Click(sender As Object, e As System.EventArgs) Handles btnAExeFileBrowse.Click
 
-        Dim fbdSelectFile As New OpenFileDialog
-        With fbdSelectFile
+        Dim ofdSelectFile As New OpenFileDialog
+        With ofdSelectFile
             .FileName = txtAExeFile.Text
             .Filter = "Exe files|*.exe"
         End With
-        fbdSelectFile.ShowDialog()
-        If fbdSelectFile.FileName <> "" Then
+        ofdSelectFile.ShowDialog()
+        If ofdSelectFile.FileName <> "" Then
             ' Program paths are stored in full.
-            txtAExeFile.Text = fbdSelectFile.FileName
-            My.Settings.AExeFile = fbdSelectFile.FileName
+            txtAExeFile.Text = ofdSelectFile.FileName
+            My.Settings.AExeFile = ofdSelectFile.FileName
             My.Settings.Save()
         End If
     End Sub
 
     Private Sub btnBExeFileBrowse_Click(sender As Object, e As System.EventArgs) Handles btnBExeFileBrowse.Click
-        Dim fbdSelectFile As New OpenFileDialog
-        With fbdSelectFile
+        Dim ofdSelectFile As New OpenFileDialog
+        With ofdSelectFile
             .FileName = txtBExeFile.Text
             .Filter = "Exe files|*.exe"
         End With
-        fbdSelectFile.ShowDialog()
-        If fbdSelectFile.FileName <> "" Then
-            txtBExeFile.Text = fbdSelectFile.FileName
-            My.Settings.BExeFile = fbdSelectFile.FileName
+        ofdSelectFile.ShowDialog()
+        If ofdSelectFile.FileName <> "" Then
+            txtBExeFile.Text = ofdSelectFile.FileName
+            My.Settings.BExeFile = ofdSelectFile.FileName
             My.Settings.Save()
         End If
     End Sub
