@@ -2,7 +2,7 @@ Imports System.IO
 Imports NetTEMP16
 
 ''' <summary>What timSaveFileAndAlarm and the alarms do with the readings.</summary>
-Public Class TimedJobTests
+Public Class RecordAlarmAndMailTests
     Inherits FormTests
 
     Public Sub New()
